@@ -1,0 +1,20 @@
+Public Class ebay
+    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+        ' Only the main screen is raised; this form stays open beneath it.
+        formmain.Show()
+        formmain.BringToFront()
+    End Sub
+
+    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+        ' Back does nothing at the history's start.
+        If WebBrowser1.CanGoBack Then
+            WebBrowser1.GoBack()
+        End If
+    End Sub
+
+    Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
+        If WebBrowser1.CanGoForward Then
+            WebBrowser1.GoForward()
+        End If
+    End Sub
+End Class
