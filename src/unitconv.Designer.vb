@@ -2,6 +2,7 @@ Imports System.Drawing
 Imports System.ComponentModel
 Imports System.Windows.Forms
 Imports Microsoft.VisualBasic
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class unitconv
     Inherits System.Windows.Forms.Form
 

@@ -254,10 +254,10 @@ Public Class unitconv
 
         'code for ---------acres / square feet ---------------------
         If (ComboBoxunits.SelectedIndex = 0) Then
-            ' Forward multiplies and reverse divides by the same factor: 2 acres gives 2 * 43545 =
-            ' 87090.
-            If (switch = 0) Then variableb = variablea * 43545
-            If (switch = 1) Then variableb = variablea / 43545
+            ' Forward multiplies and reverse divides by the same factor: 2 acres gives 2 * 43560 =
+            ' 87120.
+            If (switch = 0) Then variableb = variablea * 43560
+            If (switch = 1) Then variableb = variablea / 43560
         End If
 
         'code for---------acres / sq meters------------------
