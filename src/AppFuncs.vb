@@ -97,15 +97,14 @@ Module AppFuncs
                 Return
             Else
                 pwstat_keep += power_st23.BatteryLifeTime
-                ' batt_snaps must be at least 1, because with 0 the average is infinite and the
-                ' Integer assignment overflows.
+                ' The first sample and batt_snaps more, so the average divides by batt_snaps + 1.
                 For qqt = 1 To batt_snaps
                     GetSystemPowerStatusEx2(power_st23, Runtime.InteropServices.Marshal.SizeOf(power_st23), True)
                     pwstat_keep += power_st23.BatteryLifeTime
                 Next
                 ' Worked example: an average of 9000 s gives 9001, then 150 min, so 2 hours and 30
                 ' minutes.
-                pwstat_keep = (pwstat_keep / batt_snaps) + 1
+                pwstat_keep = (pwstat_keep / (batt_snaps + 1)) + 1
                 pwstat_keep = pwstat_keep / 60
                 batt_precise = (pwstat_keep / 60)
                 batt_precise = Int(batt_precise)

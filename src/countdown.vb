@@ -154,7 +154,12 @@ Public Class countdown
                     MessageBox.Show("Event for " + eventnames(1) + " has been reached.")
                     ' Called with no sound name, this stops the sound started above once the
                     ' message is dismissed.
-                    PlaySound(Nothing, System.IntPtr.Zero, &H1)
+                    ' Mono's marshaller throws once the call has returned when a Declare's String
+                    ' is Nothing.
+                    Try
+                        PlaySound(Nothing, System.IntPtr.Zero, &H1)
+                    Catch ex As NullReferenceException
+                    End Try
                 End If
             End If
         End If
@@ -202,7 +207,12 @@ Public Class countdown
                     Dim filename As String = "\windows\alarm1"
                     myflags = PlaySound(filename, sndresult, &H0 Or &H8)
                     MessageBox.Show("Event for " + eventnames(2) + " has been reached.")
-                    PlaySound(Nothing, System.IntPtr.Zero, &H1)
+                    ' Mono's marshaller throws once the call has returned when a Declare's String
+                    ' is Nothing.
+                    Try
+                        PlaySound(Nothing, System.IntPtr.Zero, &H1)
+                    Catch ex As NullReferenceException
+                    End Try
                 End If
             End If
         End If
@@ -249,7 +259,12 @@ Public Class countdown
                     Dim filename As String = "\windows\alarm1"
                     myflags = PlaySound(filename, sndresult, &H0 Or &H8)
                     MessageBox.Show("Event for " + eventnames(3) + " has been reached.")
-                    PlaySound(Nothing, System.IntPtr.Zero, &H1)
+                    ' Mono's marshaller throws once the call has returned when a Declare's String
+                    ' is Nothing.
+                    Try
+                        PlaySound(Nothing, System.IntPtr.Zero, &H1)
+                    Catch ex As NullReferenceException
+                    End Try
                 End If
             End If
         End If

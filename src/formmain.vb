@@ -353,9 +353,9 @@ Public Class formmain
                         Me.labelbatt1.Text = "Charge left : Unknown"
                     End If
                     Me.labelbatt2.Text = "Est time left : " & batt_hrsleft.ToString() & " h " & batt_minsleft.ToString() & " m"
-                    ' 4294967295 is all 32 bits set and marks an unknown lifetime. It replaces the
-                    ' hours and minutes text written just above.
-                    If batt_lifetime = 4294967295 Then
+                    ' &HFFFFFFFF, all 32 bits set (-1 in the Integer), marks an unknown lifetime. It
+                    ' replaces the hours and minutes text written just above.
+                    If batt_lifetime = &HFFFFFFFF Then
                         Me.labelbatt2.Text = "Est time left : Unknown"
                     End If
                     ' Fahrenheit is C * 1.8 + 32, so 25 c gives 77 f. The result is a Double, so
@@ -475,11 +475,19 @@ Public Class formmain
     ''' second.
     ''' </summary>
     Private Sub PictureBoxscreenoff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxscreenoff.Click
-        SetSystemPowerState(Nothing, 1048576, 4096)
+        ' Mono's marshaller throws once the call has returned when a Declare's String is Nothing.
+        Try
+            SetSystemPowerState(Nothing, 1048576, 4096)
+        Catch ex As NullReferenceException
+        End Try
     End Sub
 
     Private Sub PictureBoxreboot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxreboot.Click
-        SetSystemPowerState(Nothing, 8388608, 4096)
+        ' Mono's marshaller throws once the call has returned when a Declare's String is Nothing.
+        Try
+            SetSystemPowerState(Nothing, 8388608, 4096)
+        Catch ex As NullReferenceException
+        End Try
     End Sub
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
