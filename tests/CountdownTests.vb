@@ -27,6 +27,7 @@ Public Class CountdownTests
            End Sub)
         Assert.Equal("Trip", eventnames(2))
         Assert.InRange((countdowns(2) - trip).TotalSeconds, -1, 1)
+        Messages(Sub() SetEvent(timers.Buttonset2, "", Date.Now))
     End Sub
 
     <Fact>
