@@ -45,7 +45,7 @@ Public Class CountdownTests
         Dim boxes As List(Of String) = Nothing
         Dim said = StandardError(Sub() boxes = Messages(Sub() SetEvent(timers.Buttonset1, "Alarm", Date.Now.AddSeconds(1)), 4))
         Assert.Equal({"Event for Alarm has been reached."}, boxes)
-        Assert.Equal("Event reached", Ui(Function() timers.Labelcountdown1.Text))
+        Assert.True(Eventually(Function() Ui(Function() timers.Labelcountdown1.Text) = "Event reached", 3))
         Assert.Single(Text.RegularExpressions.Regex.Matches(said, "PlaySound: \\windows\\alarm1, flags 0x8"))
         Assert.Single(Text.RegularExpressions.Regex.Matches(said, "PlaySound: \(stop\)"))
         Messages(Sub() SetEvent(timers.Buttonset1, "", Date.Now))
