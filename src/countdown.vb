@@ -150,7 +150,7 @@ Public Class countdown
                     Dim myflags As Boolean
                     Dim sndresult As IntPtr
                     Dim filename As String = "\windows\alarm1"
-                    myflags = PlaySound(filename, sndresult, &H0 Or &H8)
+                    myflags = PlaySound(filename, sndresult, &H1 Or &H8)
                     MessageBox.Show("Event for " + eventnames(1) + " has been reached.")
                     ' Called with no sound name, this stops the sound started above once the
                     ' message is dismissed.
@@ -205,7 +205,7 @@ Public Class countdown
                     Dim myflags As Boolean
                     Dim sndresult As IntPtr
                     Dim filename As String = "\windows\alarm1"
-                    myflags = PlaySound(filename, sndresult, &H0 Or &H8)
+                    myflags = PlaySound(filename, sndresult, &H1 Or &H8)
                     MessageBox.Show("Event for " + eventnames(2) + " has been reached.")
                     ' Mono's marshaller throws once the call has returned when a Declare's String
                     ' is Nothing.
@@ -257,7 +257,7 @@ Public Class countdown
                     Dim myflags As Boolean
                     Dim sndresult As IntPtr
                     Dim filename As String = "\windows\alarm1"
-                    myflags = PlaySound(filename, sndresult, &H0 Or &H8)
+                    myflags = PlaySound(filename, sndresult, &H1 Or &H8)
                     MessageBox.Show("Event for " + eventnames(3) + " has been reached.")
                     ' Mono's marshaller throws once the call has returned when a Declare's String
                     ' is Nothing.

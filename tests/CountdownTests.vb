@@ -41,13 +41,21 @@ Public Class CountdownTests
     End Sub
 
     <Fact>
-    Sub A_reached_event_shows_Event_reached_and_sounds_its_alarm_once()
+    Sub Each_reached_event_shows_Event_reached_and_sounds_its_looping_alarm_in_the_background_once()
         Dim boxes As List(Of String) = Nothing
-        Dim said = StandardError(Sub() boxes = Messages(Sub() SetEvent(timers.Buttonset1, "Alarm", Date.Now.AddSeconds(1)), 4))
-        Assert.Equal({"Event for Alarm has been reached."}, boxes)
-        Assert.True(Eventually(Function() Ui(Function() timers.Labelcountdown1.Text) = "Event reached", 3))
-        Assert.Single(Text.RegularExpressions.Regex.Matches(said, "PlaySound: \\windows\\alarm1, flags 0x8"))
-        Assert.Single(Text.RegularExpressions.Regex.Matches(said, "PlaySound: \(stop\)"))
-        Messages(Sub() SetEvent(timers.Buttonset1, "", Date.Now))
+        Dim said = StandardError(Sub() boxes = Messages(Sub()
+                                                            SetEvent(timers.Buttonset1, "One", Date.Now.AddSeconds(1))
+                                                            SetEvent(timers.Buttonset2, "Two", Date.Now.AddSeconds(3))
+                                                            SetEvent(timers.Buttonset3, "Three", Date.Now.AddSeconds(5))
+                                                        End Sub, 7))
+        Assert.Equal({"Event for One has been reached.", "Event for Two has been reached.", "Event for Three has been reached."}, boxes)
+        Assert.True(Eventually(Function() Ui(Function() {timers.Labelcountdown1.Text, timers.Labelcountdown2.Text, timers.Labelcountdown3.Text}.All(Function(text) text = "Event reached")), 3))
+        Assert.Equal(3, Text.RegularExpressions.Regex.Matches(said, "PlaySound: \\windows\\alarm1, flags 0x9").Count)
+        Assert.Equal(3, Text.RegularExpressions.Regex.Matches(said, "PlaySound: \(stop\)").Count)
+        Messages(Sub()
+                     SetEvent(timers.Buttonset1, "", Date.Now)
+                     SetEvent(timers.Buttonset2, "", Date.Now)
+                     SetEvent(timers.Buttonset3, "", Date.Now)
+                 End Sub)
     End Sub
 End Class
