@@ -286,9 +286,9 @@ Public Class unitconv
 
         'code for ---------fahrenheit / Celsius ---------------------
         If (ComboBoxunits.SelectedIndex = 5) Then
-            ' The two directions use different formulas: 212 F gives (212 - 32) * 0.555 = 99.9,
-            ' and 100 C gives 100 * 1.8 + 32 = 212.
-            If (switch = 0) Then variableb = (variablea - 32) * 0.555
+            ' The two directions undo each other: 212 F gives (212 - 32) / 1.8 = 100, and 100 C
+            ' gives 100 * 1.8 + 32 = 212.
+            If (switch = 0) Then variableb = (variablea - 32) / 1.8
             If (switch = 1) Then variableb = (variablea * 1.8) + 32
         End If
 

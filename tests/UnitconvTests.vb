@@ -43,7 +43,7 @@ Public Class UnitconvTests
     <Fact>
     Sub Fahrenheit_and_Celsius_each_way_use_their_own_formula()
         Choose(5)
-        Assert.Equal("99.9", Convert("212"))
+        Assert.Equal("100", Convert("212"))
         Ui(Sub() converter.MenuItem3.PerformClick())
         Assert.Equal("212", Convert("100"))
     End Sub
