@@ -477,7 +477,7 @@ Public Class formmain
     Private Sub PictureBoxscreenoff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxscreenoff.Click
         ' Mono's marshaller throws once the call has returned when a Declare's String is Nothing.
         Try
-            SetSystemPowerState(Nothing, 1048576, 4096)
+            SetSystemPowerState(Nothing, POWER_STATE_IDLE, POWER_FORCE)
         Catch ex As NullReferenceException
         End Try
     End Sub
@@ -485,7 +485,7 @@ Public Class formmain
     Private Sub PictureBoxreboot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxreboot.Click
         ' Mono's marshaller throws once the call has returned when a Declare's String is Nothing.
         Try
-            SetSystemPowerState(Nothing, 8388608, 4096)
+            SetSystemPowerState(Nothing, POWER_STATE_RESET, POWER_FORCE)
         Catch ex As NullReferenceException
         End Try
     End Sub
