@@ -147,17 +147,15 @@ Public Class countdown
                     ' The flag is set before the sound and the modal message, so timer ticks that
                     ' arrive while the message is open do not start a second alarm for this event.
                     alarmflag1 = 1 'stop looping of sound
-                    Dim myflags As Boolean
-                    Dim sndresult As IntPtr
                     Dim filename As String = "\windows\alarm1"
-                    myflags = PlaySound(filename, sndresult, &H1 Or &H8)
+                    PlaySound(filename, System.IntPtr.Zero, PlaySoundFlags.SND_ASYNC Or PlaySoundFlags.SND_LOOP)
                     MessageBox.Show("Event for " + eventnames(1) + " has been reached.")
                     ' Called with no sound name, this stops the sound started above once the
                     ' message is dismissed.
                     ' Mono's marshaller throws once the call has returned when a Declare's String
                     ' is Nothing.
                     Try
-                        PlaySound(Nothing, System.IntPtr.Zero, &H1)
+                        PlaySound(Nothing, System.IntPtr.Zero, PlaySoundFlags.SND_ASYNC)
                     Catch ex As NullReferenceException
                     End Try
                 End If
@@ -202,15 +200,13 @@ Public Class countdown
                 Labelcountdown2.Text = "Event reached"
                 If alarmflag2 = 0 Then
                     alarmflag2 = 1 'stop looping of sound
-                    Dim myflags As Boolean
-                    Dim sndresult As IntPtr
                     Dim filename As String = "\windows\alarm1"
-                    myflags = PlaySound(filename, sndresult, &H1 Or &H8)
+                    PlaySound(filename, System.IntPtr.Zero, PlaySoundFlags.SND_ASYNC Or PlaySoundFlags.SND_LOOP)
                     MessageBox.Show("Event for " + eventnames(2) + " has been reached.")
                     ' Mono's marshaller throws once the call has returned when a Declare's String
                     ' is Nothing.
                     Try
-                        PlaySound(Nothing, System.IntPtr.Zero, &H1)
+                        PlaySound(Nothing, System.IntPtr.Zero, PlaySoundFlags.SND_ASYNC)
                     Catch ex As NullReferenceException
                     End Try
                 End If
@@ -254,15 +250,13 @@ Public Class countdown
                 Labelcountdown3.Text = "Event reached"
                 If alarmflag3 = 0 Then
                     alarmflag3 = 1 'stop looping of sound
-                    Dim myflags As Boolean
-                    Dim sndresult As IntPtr
                     Dim filename As String = "\windows\alarm1"
-                    myflags = PlaySound(filename, sndresult, &H1 Or &H8)
+                    PlaySound(filename, System.IntPtr.Zero, PlaySoundFlags.SND_ASYNC Or PlaySoundFlags.SND_LOOP)
                     MessageBox.Show("Event for " + eventnames(3) + " has been reached.")
                     ' Mono's marshaller throws once the call has returned when a Declare's String
                     ' is Nothing.
                     Try
-                        PlaySound(Nothing, System.IntPtr.Zero, &H1)
+                        PlaySound(Nothing, System.IntPtr.Zero, PlaySoundFlags.SND_ASYNC)
                     Catch ex As NullReferenceException
                     End Try
                 End If
