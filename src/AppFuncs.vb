@@ -74,14 +74,14 @@ Module AppFuncs
         batt_minsleft = 0
         batt_onac = 0
         Dim batt_avglife As Integer = 0
-        Dim qqt As Integer = 0
+        Dim snap As Integer = 0
         Dim batt_precise As Decimal = 0
-        Dim antimony As Integer = 0
+        Dim batt_hrsinmins As Integer = 0
         Dim pwstat_keep As Integer = 0
-        Dim power_st23 As New power_st2
+        Dim power_status As New power_st2
         Dim return1 As Integer
         pwstat_keep = 0
-        return1 = GetSystemPowerStatusEx2(power_st23, Runtime.InteropServices.Marshal.SizeOf(power_st23), True)
+        return1 = GetSystemPowerStatusEx2(power_status, Runtime.InteropServices.Marshal.SizeOf(power_status), True)
 
         ' A zero return means the call failed, and batt_calccall False marks the globals as not
         ' refreshed.
@@ -89,18 +89,18 @@ Module AppFuncs
             batt_calccall = False
         ElseIf return1 > 0 Then
             'segment to check if on ac
-            If power_st23.ACLineStatus = 1 Then
+            If power_status.ACLineStatus = 1 Then
                 batt_onac = 1
                 batt_calccall = True
-                batt_chargerate = power_st23.BatteryCurrent
-                batt_status = power_st23.BatteryFlag
+                batt_chargerate = power_status.BatteryCurrent
+                batt_status = power_status.BatteryFlag
                 Return
             Else
-                pwstat_keep += power_st23.BatteryLifeTime
+                pwstat_keep += power_status.BatteryLifeTime
                 ' The first sample and batt_snaps more, so the average divides by batt_snaps + 1.
-                For qqt = 1 To batt_snaps
-                    GetSystemPowerStatusEx2(power_st23, Runtime.InteropServices.Marshal.SizeOf(power_st23), True)
-                    pwstat_keep += power_st23.BatteryLifeTime
+                For snap = 1 To batt_snaps
+                    GetSystemPowerStatusEx2(power_status, Runtime.InteropServices.Marshal.SizeOf(power_status), True)
+                    pwstat_keep += power_status.BatteryLifeTime
                 Next
                 ' Worked example: an average of 9000 s gives 9001, then 150 min, so 2 hours and 30
                 ' minutes.
@@ -108,17 +108,17 @@ Module AppFuncs
                 pwstat_keep = pwstat_keep / 60
                 batt_precise = (pwstat_keep / 60)
                 batt_precise = Int(batt_precise)
-                antimony = batt_precise * 60
-                batt_avglife = pwstat_keep - antimony
+                batt_hrsinmins = batt_precise * 60
+                batt_avglife = pwstat_keep - batt_hrsinmins
 
                 ' Percent, temperature and current come from the last sample only.
-                batt_percleft = power_st23.BatteryLifePercent
+                batt_percleft = power_status.BatteryLifePercent
 
                 batt_hrsleft = batt_precise
                 batt_minsleft = batt_avglife
-                batt_temp = power_st23.BatteryTemperature
-                batt_chargerate = power_st23.BatteryCurrent
-                batt_lifetime = power_st23.BatteryLifeTime
+                batt_temp = power_status.BatteryTemperature
+                batt_chargerate = power_status.BatteryCurrent
+                batt_lifetime = power_status.BatteryLifeTime
                 batt_calccall = True
             End If
         End If
@@ -132,24 +132,24 @@ Module AppFuncs
         mem_status.dwLength = Runtime.InteropServices.Marshal.SizeOf(mem_status)
         GlobalMemoryStatus(mem_status)
         ' A megabyte here is 1,000,000 bytes, e.g. 64,000,000 shows as "64.0 MB".
-        mem_total_mb = CDec(mem_status.dwTotalPhys / 1000000.0)
-        mem_avail_mb = CDec(mem_status.dwAvailPhys / 1000000.0)
+        mem_total_mb = mem_status.dwTotalPhys / 1000000.0
+        mem_avail_mb = mem_status.dwAvailPhys / 1000000.0
 
         mem_perc = mem_status.dwMemoryLoad
         mem_total = Format(mem_total_mb, "####.0") + " MB"
-        mem_avail = Format((mem_avail_mb), "####.0") + " MB"
+        mem_avail = Format(mem_avail_mb, "####.0") + " MB"
     End Sub
 
     Sub calc_temp()
-        Dim power_st000 As New power_st2
-        Dim temp_temp As Integer
-        temp_temp = GetSystemPowerStatusEx2(power_st000, Runtime.InteropServices.Marshal.SizeOf(power_st000), True)
-        temp_read = power_st000.BatteryTemperature
+        Dim power_status As New power_st2
+        Dim return1 As Integer
+        return1 = GetSystemPowerStatusEx2(power_status, Runtime.InteropServices.Marshal.SizeOf(power_status), True)
+        temp_read = power_status.BatteryTemperature
         ' temp_read is 0 on failure and 1 on AC power, and the AC check runs last, so callers must
         ' treat these values as flags.
-        If temp_temp = 0 Then temp_read = 0
+        If return1 = 0 Then temp_read = 0
 
-        If power_st000.ACLineStatus = 1 Then temp_read = 1
+        If power_status.ACLineStatus = 1 Then temp_read = 1
 
 
     End Sub
